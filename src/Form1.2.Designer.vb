@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Save As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_SeiNo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Name As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LblSei_Koku1 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Koku2 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Koku3 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Koku4 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Koku5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lb_Koku5 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Koku4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Koku3 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Koku2 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Koku1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblSei_San4 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_San3 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_San2 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_San1 As System.Windows.Forms.Label
+    Friend WithEvents Lb_San4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_San3 As System.Windows.Forms.Label
+    Friend WithEvents Lb_San2 As System.Windows.Forms.Label
+    Friend WithEvents Lb_San1 As System.Windows.Forms.Label
+    Friend WithEvents GrSei_Sei As System.Windows.Forms.GroupBox
+    Friend WithEvents LblSei_Sei3 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Sei2 As System.Windows.Forms.Label
+    Friend WithEvents LblSei_Sei1 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Sei3 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Sei2 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Sei1 As System.Windows.Forms.Label
+    Friend WithEvents TxtBox_KouSyo As System.Windows.Forms.TextBox
+    Friend WithEvents Lb_Man4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Man8 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Man7 As System.Windows.Forms.Label
+    Friend WithEvents LB_Man6 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Man5 As System.Windows.Forms.Label
+    Friend WithEvents Lb_Man9 As System.Windows.Forms.Label
+
+    Friend WithEvents Lb_Syutei As System.Windows.Forms.Label
+    Friend WithEvents Lb_Jyu As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan5 As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan9 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan8 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan7 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan6 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan5 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuteiMan4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan9 As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan8 As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan7 As System.Windows.Forms.Label
+    Friend WithEvents Lb_JyuMan6 As System.Windows.Forms.Label
+    Friend WithEvents Lb_SyuMan4 As System.Windows.Forms.Label
+    Friend WithEvents Lb_KesMan9 As System.Windows.Forms.Label
+    Friend WithEvents Lb_KesMan8 As System.Windows.Forms.Label
+End Class

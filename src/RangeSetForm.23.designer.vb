@@ -1,0 +1,4 @@
+Partial Class RangeSetForm
+    Inherits System.Windows.Forms.Form
+
+End Class

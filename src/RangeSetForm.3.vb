@@ -1,0 +1,4 @@
+Partial Public Class RangeSetForm
+    Inherits System.Windows.Forms.Form
+
+End Class
