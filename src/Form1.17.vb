@@ -59,9 +59,9 @@ Partial Public Class Form1
             Syoken.BackgroundImage = Nothing
             Syoken.BackColor = Color.Black
             Syoken.ForeColor = Color.White
-            Setting.BackgroundImage = Nothing
-            Setting.BackColor = Color.Black
-            Setting.ForeColor = Color.White
+            SettingTab.BackgroundImage = Nothing
+            SettingTab.BackColor = Color.Black
+            SettingTab.ForeColor = Color.White
             Infomation.BackgroundImage = Nothing
             Infomation.BackColor = Color.Black
             Infomation.ForeColor = Color.White
@@ -117,9 +117,9 @@ Partial Public Class Form1
             Syoken.BackgroundImage = My.Resources.グリグラ1
             Syoken.BackColor = Color.Transparent
             Syoken.ForeColor = Color.Black
-            Setting.BackgroundImage = My.Resources.グリグラ1
-            Setting.BackColor = Color.Transparent
-            Setting.ForeColor = Color.Black
+            SettingTab.BackgroundImage = My.Resources.グリグラ1
+            SettingTab.BackColor = Color.Transparent
+            SettingTab.ForeColor = Color.Black
             Infomation.BackgroundImage = My.Resources.グリグラ1
             Infomation.BackColor = Color.Transparent
             Infomation.ForeColor = Color.Black

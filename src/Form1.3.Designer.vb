@@ -60,7 +60,7 @@ Partial Class Form1
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_AllClear As System.Windows.Forms.Button
-    Friend WithEvents Setting As System.Windows.Forms.TabPage
+    Friend WithEvents SettingTab As System.Windows.Forms.TabPage
     Friend WithEvents Num_Kumi As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Num_Gakunen As System.Windows.Forms.NumericUpDown

@@ -173,7 +173,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.TxtBox_KakuKyoSyo = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Setting = New System.Windows.Forms.TabPage()
+        Me.SettingTab = New System.Windows.Forms.TabPage()
         Me.ChBox_SyussekiMo = New System.Windows.Forms.CheckBox()
         Me.SettingClearBtn = New System.Windows.Forms.Button()
         Me.Label30 = New System.Windows.Forms.Label()
@@ -281,7 +281,7 @@ Partial Class Form1
         Me.Syuseki.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
         Me.Syoken.SuspendLayout()
-        Me.Setting.SuspendLayout()
+        Me.SettingTab.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
         Me.Panel2.SuspendLayout()
         CType(Me.Num_Gakunen, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1009,7 +1009,7 @@ Partial Class Form1
         Me.TabControl1.Controls.Add(Me.Koudou)
         Me.TabControl1.Controls.Add(Me.Syuseki)
         Me.TabControl1.Controls.Add(Me.Syoken)
-        Me.TabControl1.Controls.Add(Me.Setting)
+        Me.TabControl1.Controls.Add(Me.SettingTab)
         Me.TabControl1.Controls.Add(Me.Infomation)
         Me.TabControl1.Controls.Add(Me.HomeP)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -2135,35 +2135,35 @@ Partial Class Form1
         '
         'Setting
         '
-        Me.Setting.BackgroundImage = My.Resources.Resources.グリグラ1
-        Me.Setting.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Setting.Controls.Add(Me.ChBox_SyussekiMo)
-        Me.Setting.Controls.Add(Me.SettingClearBtn)
-        Me.Setting.Controls.Add(Me.Label30)
-        Me.Setting.Controls.Add(Me.LoadBtn)
-        Me.Setting.Controls.Add(Me.Label22)
-        Me.Setting.Controls.Add(Me.GroupBox9)
-        Me.Setting.Controls.Add(Me.Lb_SettingM9)
-        Me.Setting.Controls.Add(Me.Lb_SettingM8)
-        Me.Setting.Controls.Add(Me.Lb_SettingM7)
-        Me.Setting.Controls.Add(Me.Lb_SettingM6)
-        Me.Setting.Controls.Add(Me.Lb_SettingM5)
-        Me.Setting.Controls.Add(Me.Lb_SettingM4)
-        Me.Setting.Controls.Add(Me.Label13)
-        Me.Setting.Controls.Add(Me.Txt_SetMan9)
-        Me.Setting.Controls.Add(Me.Txt_SetMan8)
-        Me.Setting.Controls.Add(Me.Txt_SetMan7)
-        Me.Setting.Controls.Add(Me.Txt_SetMan6)
-        Me.Setting.Controls.Add(Me.Txt_SetMan5)
-        Me.Setting.Controls.Add(Me.Txt_SetMan4)
-        Me.Setting.Controls.Add(Me.Btn_Setting)
-        Me.Setting.Controls.Add(Me.Label8)
-        Me.Setting.Location = New System.Drawing.Point(4, 22)
-        Me.Setting.Name = "Setting"
-        Me.Setting.Size = New System.Drawing.Size(677, 357)
-        Me.Setting.TabIndex = 3
-        Me.Setting.Text = "設　定"
-        Me.Setting.UseVisualStyleBackColor = True
+        Me.SettingTab.BackgroundImage = My.Resources.Resources.グリグラ1
+        Me.SettingTab.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.SettingTab.Controls.Add(Me.ChBox_SyussekiMo)
+        Me.SettingTab.Controls.Add(Me.SettingClearBtn)
+        Me.SettingTab.Controls.Add(Me.Label30)
+        Me.SettingTab.Controls.Add(Me.LoadBtn)
+        Me.SettingTab.Controls.Add(Me.Label22)
+        Me.SettingTab.Controls.Add(Me.GroupBox9)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM9)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM8)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM7)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM6)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM5)
+        Me.SettingTab.Controls.Add(Me.Lb_SettingM4)
+        Me.SettingTab.Controls.Add(Me.Label13)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan9)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan8)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan7)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan6)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan5)
+        Me.SettingTab.Controls.Add(Me.Txt_SetMan4)
+        Me.SettingTab.Controls.Add(Me.Btn_Setting)
+        Me.SettingTab.Controls.Add(Me.Label8)
+        Me.SettingTab.Location = New System.Drawing.Point(4, 22)
+        Me.SettingTab.Name = "Setting"
+        Me.SettingTab.Size = New System.Drawing.Size(677, 357)
+        Me.SettingTab.TabIndex = 3
+        Me.SettingTab.Text = "設　定"
+        Me.SettingTab.UseVisualStyleBackColor = True
         '
         'ChBox_SyussekiMo
         '
@@ -3029,8 +3029,8 @@ Partial Class Form1
         Me.GroupBox3.PerformLayout()
         Me.Syoken.ResumeLayout(False)
         Me.Syoken.PerformLayout()
-        Me.Setting.ResumeLayout(False)
-        Me.Setting.PerformLayout()
+        Me.SettingTab.ResumeLayout(False)
+        Me.SettingTab.PerformLayout()
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()
         Me.Panel2.ResumeLayout(False)

@@ -117,6 +117,8 @@ Partial Public Class RangeSetForm
             Koug_NissSyussekiRange_Array = ReadLineToArray(sr.ReadLine).Clone
             sr.Close()
             Teig_ArrayToRange()
+            Chug_ArrayToRange()
+            Koug_ArrayToRange()
         End If
 
         ' Each count must match the controls on the form and half the entries on that file line.
@@ -175,6 +177,83 @@ Partial Public Class RangeSetForm
         Cursor = Cursors.WaitCursor
         Cursor = Cursors.Default
 
+    End Sub
+
+#Region "コントロールの設定をファイルに書き出す"
+    ''' <summary>
+    ''' The reverse of ComAndNumReClear: reads the ControlNum pairs back into RangeArray and writes
+    ''' them as one comma-separated line, column then row, e.g. "B,2,G,2,I,2,L,2,Q,2,S,2".
+    ''' </summary>
+    Private Sub ComAndNumToArray(ByVal ControlNum As Integer, ByVal ControlName As String, ByVal TeiChuKou As String, ByRef RangeArray() As String, ByVal sw As System.IO.StreamWriter)
+        Dim hash As Hashtable = CreateControlCollection(Me)
+        ReDim RangeArray(ControlNum * 2 - 1)
+        For i As Integer = 1 To ControlNum
+            RangeArray(i * 2 - 2) = hash(TeiChuKou & "Com" & ControlName & "_" & i).SelectedItem
+            RangeArray(i * 2 - 1) = CStr(hash(TeiChuKou & "Num" & ControlName & "_" & i).Value)
+        Next
+        sw.WriteLine(String.Join(",", RangeArray))
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Takes every pair on the three tabs into the range arrays, writes Setting\CellSetting.seia in
+    ''' the 45-line order that CellSetting_Load and CellSetting_Loads read, and rebuilds the joined
+    ''' addresses so the next save uses the new cells.
+    ''' </summary>
+    Private Sub CellSetting_Write()
+        System.IO.Directory.CreateDirectory(Application.StartupPath & "\Setting")
+        Using sw As New System.IO.StreamWriter(Application.StartupPath & "\Setting\CellSetting.seia")
+            ComAndNumToArray(6, "Kihon", Teig, Teig_KihonRange_Array, sw)
+            ComAndNumToArray(10, "Kou", Teig, Teig_KouRange_Array, sw)
+            ComAndNumToArray(3, "Toku", Teig, Teig_TokuRange_Array, sw)
+            ComAndNumToArray(5, "Koku", Teig, Teig_KokuRange_Array, sw)
+            ComAndNumToArray(4, "San", Teig, Teig_SanRange_Array, sw)
+            ComAndNumToArray(3, "Sei", Teig, Teig_SeiRange_Array, sw)
+            ComAndNumToArray(4, "On", Teig, Teig_OnRange_Array, sw)
+            ComAndNumToArray(4, "Zu", Teig, Teig_ZuRange_Array, sw)
+            ComAndNumToArray(3, "Tai", Teig, Teig_TaiRange_Array, sw)
+            ComAndNumToArray(3, "Shoken", Teig, Teig_ShokenRange_Array, sw)
+            ComAndNumToArray(13, "JyuN", Teig, Teig_NissJyugyoRange_Array, sw)
+            ComAndNumToArray(13, "SyuTei", Teig, Teig_NissSyuteiRange_Array, sw)
+            ComAndNumToArray(13, "KesN", Teig, Teig_NissKessekiRange_Array, sw)
+            ComAndNumToArray(13, "Syusseki", Teig, Teig_NissSyussekiRange_Array, sw)
+
+            ComAndNumToArray(6, "Kihon", Chug, Chug_KihonRange_Array, sw)
+            ComAndNumToArray(10, "Kou", Chug, Chug_KouRange_Array, sw)
+            ComAndNumToArray(4, "Toku", Chug, Chug_TokuRange_Array, sw)
+            ComAndNumToArray(5, "Koku", Chug, Chug_KokuRange_Array, sw)
+            ComAndNumToArray(4, "Sya", Chug, Chug_SyaRange_Array, sw)
+            ComAndNumToArray(4, "San", Chug, Chug_SanRange_Array, sw)
+            ComAndNumToArray(4, "Rika", Chug, Chug_RikaRange_Array, sw)
+            ComAndNumToArray(4, "On", Chug, Chug_OnRange_Array, sw)
+            ComAndNumToArray(4, "Zu", Chug, Chug_ZuRange_Array, sw)
+            ComAndNumToArray(4, "Tai", Chug, Chug_TaiRange_Array, sw)
+            ComAndNumToArray(4, "Shoken", Chug, Chug_ShokenRange_Array, sw)
+            ComAndNumToArray(13, "JyuN", Chug, Chug_NissJyugyoRange_Array, sw)
+            ComAndNumToArray(13, "SyuTei", Chug, Chug_NissSyuteiRange_Array, sw)
+            ComAndNumToArray(13, "KesN", Chug, Chug_NissKessekiRange_Array, sw)
+            ComAndNumToArray(13, "Syusseki", Chug, Chug_NissSyussekiRange_Array, sw)
+
+            ComAndNumToArray(6, "Kihon", Koug, Koug_KihonRange_Array, sw)
+            ComAndNumToArray(10, "Kou", Koug, Koug_KouRange_Array, sw)
+            ComAndNumToArray(4, "Toku", Koug, Koug_TokuRange_Array, sw)
+            ComAndNumToArray(5, "Koku", Koug, Koug_KokuRange_Array, sw)
+            ComAndNumToArray(4, "Sya", Koug, Koug_SyaRange_Array, sw)
+            ComAndNumToArray(4, "San", Koug, Koug_SanRange_Array, sw)
+            ComAndNumToArray(4, "Rika", Koug, Koug_RikaRange_Array, sw)
+            ComAndNumToArray(4, "On", Koug, Koug_OnRange_Array, sw)
+            ComAndNumToArray(4, "Zu", Koug, Koug_ZuRange_Array, sw)
+            ComAndNumToArray(4, "Kate", Koug, Koug_KateRange_Array, sw)
+            ComAndNumToArray(4, "Tai", Koug, Koug_TaiRange_Array, sw)
+            ComAndNumToArray(4, "Shoken", Koug, Koug_ShokenRange_Array, sw)
+            ComAndNumToArray(13, "JyuN", Koug, Koug_NissJyugyoRange_Array, sw)
+            ComAndNumToArray(13, "SyuTei", Koug, Koug_NissSyuteiRange_Array, sw)
+            ComAndNumToArray(13, "KesN", Koug, Koug_NissKessekiRange_Array, sw)
+            ComAndNumToArray(13, "Syusseki", Koug, Koug_NissSyussekiRange_Array, sw)
+        End Using
+        Teig_ArrayToRange()
+        Chug_ArrayToRange()
+        Koug_ArrayToRange()
     End Sub
 
 End Class

@@ -45,7 +45,7 @@ Partial Public Class RangeSetForm
         End Try
     End Sub
 
-    Private Sub RangeSetForm_Load(sender As Object, e As EventArgs)
+    Private Sub RangeSetForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call CellSetting_Load()
     End Sub
 End Class
