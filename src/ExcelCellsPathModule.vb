@@ -915,7 +915,8 @@ Module ExcelCellsPathModule
         Teig_TokuShoken_Range = Teig_ShokenRange_Array(2) + Teig_ShokenRange_Array(3)
         Teig_GakuShoken_Range = Teig_ShokenRange_Array(4) + Teig_ShokenRange_Array(5)
 
-        ' Pair k, at indices 2k and 2k+1, is month k+4. Pair 7, at indices 14 and 15, is month 11.
+        ' Pair k, at indices 2k and 2k+1, is month k+4 for k up to 8 (month 12), then months 1 to 3.
+        ' Pair 12, at indices 24 and 25, is Kei.
         Teig_NissJyugyo4_Range = Teig_NissJyugyoRange_Array(0) + Teig_NissJyugyoRange_Array(1)
         Teig_NissJyugyo5_Range = Teig_NissJyugyoRange_Array(2) + Teig_NissJyugyoRange_Array(3)
         Teig_NissJyugyo6_Range = Teig_NissJyugyoRange_Array(4) + Teig_NissJyugyoRange_Array(5)
@@ -924,6 +925,11 @@ Module ExcelCellsPathModule
         Teig_NissJyugyo9_Range = Teig_NissJyugyoRange_Array(10) + Teig_NissJyugyoRange_Array(11)
         Teig_NissJyugyo10_Range = Teig_NissJyugyoRange_Array(12) + Teig_NissJyugyoRange_Array(13)
         Teig_NissJyugyo11_Range = Teig_NissJyugyoRange_Array(14) + Teig_NissJyugyoRange_Array(15)
+        Teig_NissJyugyo12_Range = Teig_NissJyugyoRange_Array(16) + Teig_NissJyugyoRange_Array(17)
+        Teig_NissJyugyo1_Range = Teig_NissJyugyoRange_Array(18) + Teig_NissJyugyoRange_Array(19)
+        Teig_NissJyugyo2_Range = Teig_NissJyugyoRange_Array(20) + Teig_NissJyugyoRange_Array(21)
+        Teig_NissJyugyo3_Range = Teig_NissJyugyoRange_Array(22) + Teig_NissJyugyoRange_Array(23)
+        Teig_NissJyugyoKei_Range = Teig_NissJyugyoRange_Array(24) + Teig_NissJyugyoRange_Array(25)
 
         Teig_NissSyutei4_Range = Teig_NissSyuteiRange_Array(0) + Teig_NissSyuteiRange_Array(1)
         Teig_NissSyutei5_Range = Teig_NissSyuteiRange_Array(2) + Teig_NissSyuteiRange_Array(3)
@@ -933,6 +939,11 @@ Module ExcelCellsPathModule
         Teig_NissSyutei9_Range = Teig_NissSyuteiRange_Array(10) + Teig_NissSyuteiRange_Array(11)
         Teig_NissSyutei10_Range = Teig_NissSyuteiRange_Array(12) + Teig_NissSyuteiRange_Array(13)
         Teig_NissSyutei11_Range = Teig_NissSyuteiRange_Array(14) + Teig_NissSyuteiRange_Array(15)
+        Teig_NissSyutei12_Range = Teig_NissSyuteiRange_Array(16) + Teig_NissSyuteiRange_Array(17)
+        Teig_NissSyutei1_Range = Teig_NissSyuteiRange_Array(18) + Teig_NissSyuteiRange_Array(19)
+        Teig_NissSyutei2_Range = Teig_NissSyuteiRange_Array(20) + Teig_NissSyuteiRange_Array(21)
+        Teig_NissSyutei3_Range = Teig_NissSyuteiRange_Array(22) + Teig_NissSyuteiRange_Array(23)
+        Teig_NissSyuteiKei_Range = Teig_NissSyuteiRange_Array(24) + Teig_NissSyuteiRange_Array(25)
 
         Teig_NissKesseki4_Range = Teig_NissKessekiRange_Array(0) + Teig_NissKessekiRange_Array(1)
         Teig_NissKesseki5_Range = Teig_NissKessekiRange_Array(2) + Teig_NissKessekiRange_Array(3)
@@ -942,6 +953,11 @@ Module ExcelCellsPathModule
         Teig_NissKesseki9_Range = Teig_NissKessekiRange_Array(10) + Teig_NissKessekiRange_Array(11)
         Teig_NissKesseki10_Range = Teig_NissKessekiRange_Array(12) + Teig_NissKessekiRange_Array(13)
         Teig_NissKesseki11_Range = Teig_NissKessekiRange_Array(14) + Teig_NissKessekiRange_Array(15)
+        Teig_NissKesseki12_Range = Teig_NissKessekiRange_Array(16) + Teig_NissKessekiRange_Array(17)
+        Teig_NissKesseki1_Range = Teig_NissKessekiRange_Array(18) + Teig_NissKessekiRange_Array(19)
+        Teig_NissKesseki2_Range = Teig_NissKessekiRange_Array(20) + Teig_NissKessekiRange_Array(21)
+        Teig_NissKesseki3_Range = Teig_NissKessekiRange_Array(22) + Teig_NissKessekiRange_Array(23)
+        Teig_NissKessekiKei_Range = Teig_NissKessekiRange_Array(24) + Teig_NissKessekiRange_Array(25)
 
         Teig_NissSyusseki4_Range = Teig_NissSyussekiRange_Array(0) + Teig_NissSyussekiRange_Array(1)
         Teig_NissSyusseki5_Range = Teig_NissSyussekiRange_Array(2) + Teig_NissSyussekiRange_Array(3)
@@ -951,6 +967,11 @@ Module ExcelCellsPathModule
         Teig_NissSyusseki9_Range = Teig_NissSyussekiRange_Array(10) + Teig_NissSyussekiRange_Array(11)
         Teig_NissSyusseki10_Range = Teig_NissSyussekiRange_Array(12) + Teig_NissSyussekiRange_Array(13)
         Teig_NissSyusseki11_Range = Teig_NissSyussekiRange_Array(14) + Teig_NissSyussekiRange_Array(15)
+        Teig_NissSyusseki12_Range = Teig_NissSyussekiRange_Array(16) + Teig_NissSyussekiRange_Array(17)
+        Teig_NissSyusseki1_Range = Teig_NissSyussekiRange_Array(18) + Teig_NissSyussekiRange_Array(19)
+        Teig_NissSyusseki2_Range = Teig_NissSyussekiRange_Array(20) + Teig_NissSyussekiRange_Array(21)
+        Teig_NissSyusseki3_Range = Teig_NissSyussekiRange_Array(22) + Teig_NissSyussekiRange_Array(23)
+        Teig_NissSyussekiKei_Range = Teig_NissSyussekiRange_Array(24) + Teig_NissSyussekiRange_Array(25)
     End Sub
     ''' <summary>
     ''' Same pairing scheme as Teig_ArrayToRange, applied to the Chug arrays. The differences are
@@ -1018,7 +1039,7 @@ Module ExcelCellsPathModule
         Chug_SougouShoken_Range = Chug_ShokenRange_Array(4) + Chug_ShokenRange_Array(5)
         Chug_GakuShoken_Range = Chug_ShokenRange_Array(6) + Chug_ShokenRange_Array(7)
 
-        ' Pair k is month k+4, the same mapping as for the Teig attendance rows.
+        ' Pairs 0 to 12 are months 4 to 3 and Kei, the same mapping as for the Teig attendance rows.
         Chug_NissJyugyo4_Range = Chug_NissJyugyoRange_Array(0) + Chug_NissJyugyoRange_Array(1)
         Chug_NissJyugyo5_Range = Chug_NissJyugyoRange_Array(2) + Chug_NissJyugyoRange_Array(3)
         Chug_NissJyugyo6_Range = Chug_NissJyugyoRange_Array(4) + Chug_NissJyugyoRange_Array(5)
@@ -1027,6 +1048,11 @@ Module ExcelCellsPathModule
         Chug_NissJyugyo9_Range = Chug_NissJyugyoRange_Array(10) + Chug_NissJyugyoRange_Array(11)
         Chug_NissJyugyo10_Range = Chug_NissJyugyoRange_Array(12) + Chug_NissJyugyoRange_Array(13)
         Chug_NissJyugyo11_Range = Chug_NissJyugyoRange_Array(14) + Chug_NissJyugyoRange_Array(15)
+        Chug_NissJyugyo12_Range = Chug_NissJyugyoRange_Array(16) + Chug_NissJyugyoRange_Array(17)
+        Chug_NissJyugyo1_Range = Chug_NissJyugyoRange_Array(18) + Chug_NissJyugyoRange_Array(19)
+        Chug_NissJyugyo2_Range = Chug_NissJyugyoRange_Array(20) + Chug_NissJyugyoRange_Array(21)
+        Chug_NissJyugyo3_Range = Chug_NissJyugyoRange_Array(22) + Chug_NissJyugyoRange_Array(23)
+        Chug_NissJyugyoKei_Range = Chug_NissJyugyoRange_Array(24) + Chug_NissJyugyoRange_Array(25)
 
         Chug_NissSyutei4_Range = Chug_NissSyuteiRange_Array(0) + Chug_NissSyuteiRange_Array(1)
         Chug_NissSyutei5_Range = Chug_NissSyuteiRange_Array(2) + Chug_NissSyuteiRange_Array(3)
@@ -1036,6 +1062,11 @@ Module ExcelCellsPathModule
         Chug_NissSyutei9_Range = Chug_NissSyuteiRange_Array(10) + Chug_NissSyuteiRange_Array(11)
         Chug_NissSyutei10_Range = Chug_NissSyuteiRange_Array(12) + Chug_NissSyuteiRange_Array(13)
         Chug_NissSyutei11_Range = Chug_NissSyuteiRange_Array(14) + Chug_NissSyuteiRange_Array(15)
+        Chug_NissSyutei12_Range = Chug_NissSyuteiRange_Array(16) + Chug_NissSyuteiRange_Array(17)
+        Chug_NissSyutei1_Range = Chug_NissSyuteiRange_Array(18) + Chug_NissSyuteiRange_Array(19)
+        Chug_NissSyutei2_Range = Chug_NissSyuteiRange_Array(20) + Chug_NissSyuteiRange_Array(21)
+        Chug_NissSyutei3_Range = Chug_NissSyuteiRange_Array(22) + Chug_NissSyuteiRange_Array(23)
+        Chug_NissSyuteiKei_Range = Chug_NissSyuteiRange_Array(24) + Chug_NissSyuteiRange_Array(25)
 
         Chug_NissKesseki4_Range = Chug_NissKessekiRange_Array(0) + Chug_NissKessekiRange_Array(1)
         Chug_NissKesseki5_Range = Chug_NissKessekiRange_Array(2) + Chug_NissKessekiRange_Array(3)
@@ -1045,6 +1076,11 @@ Module ExcelCellsPathModule
         Chug_NissKesseki9_Range = Chug_NissKessekiRange_Array(10) + Chug_NissKessekiRange_Array(11)
         Chug_NissKesseki10_Range = Chug_NissKessekiRange_Array(12) + Chug_NissKessekiRange_Array(13)
         Chug_NissKesseki11_Range = Chug_NissKessekiRange_Array(14) + Chug_NissKessekiRange_Array(15)
+        Chug_NissKesseki12_Range = Chug_NissKessekiRange_Array(16) + Chug_NissKessekiRange_Array(17)
+        Chug_NissKesseki1_Range = Chug_NissKessekiRange_Array(18) + Chug_NissKessekiRange_Array(19)
+        Chug_NissKesseki2_Range = Chug_NissKessekiRange_Array(20) + Chug_NissKessekiRange_Array(21)
+        Chug_NissKesseki3_Range = Chug_NissKessekiRange_Array(22) + Chug_NissKessekiRange_Array(23)
+        Chug_NissKessekiKei_Range = Chug_NissKessekiRange_Array(24) + Chug_NissKessekiRange_Array(25)
 
         Chug_NissSyusseki4_Range = Chug_NissSyussekiRange_Array(0) + Chug_NissSyussekiRange_Array(1)
         Chug_NissSyusseki5_Range = Chug_NissSyussekiRange_Array(2) + Chug_NissSyussekiRange_Array(3)
@@ -1054,6 +1090,11 @@ Module ExcelCellsPathModule
         Chug_NissSyusseki9_Range = Chug_NissSyussekiRange_Array(10) + Chug_NissSyussekiRange_Array(11)
         Chug_NissSyusseki10_Range = Chug_NissSyussekiRange_Array(12) + Chug_NissSyussekiRange_Array(13)
         Chug_NissSyusseki11_Range = Chug_NissSyussekiRange_Array(14) + Chug_NissSyussekiRange_Array(15)
+        Chug_NissSyusseki12_Range = Chug_NissSyussekiRange_Array(16) + Chug_NissSyussekiRange_Array(17)
+        Chug_NissSyusseki1_Range = Chug_NissSyussekiRange_Array(18) + Chug_NissSyussekiRange_Array(19)
+        Chug_NissSyusseki2_Range = Chug_NissSyussekiRange_Array(20) + Chug_NissSyussekiRange_Array(21)
+        Chug_NissSyusseki3_Range = Chug_NissSyussekiRange_Array(22) + Chug_NissSyussekiRange_Array(23)
+        Chug_NissSyussekiKei_Range = Chug_NissSyussekiRange_Array(24) + Chug_NissSyussekiRange_Array(25)
     End Sub
     ''' <summary>
     ''' Same pairing scheme as Chug_ArrayToRange, with Kate pairs added between Zu and Tai.
@@ -1122,7 +1163,7 @@ Module ExcelCellsPathModule
         Koug_SougouShoken_Range = Koug_ShokenRange_Array(4) + Koug_ShokenRange_Array(5)
         Koug_GakuShoken_Range = Koug_ShokenRange_Array(6) + Koug_ShokenRange_Array(7)
 
-        ' Pair k is month k+4, the same mapping as for the other two levels.
+        ' Pairs 0 to 12 are months 4 to 3 and Kei, the same mapping as for the other two levels.
         Koug_NissJyugyo4_Range = Koug_NissJyugyoRange_Array(0) + Koug_NissJyugyoRange_Array(1)
         Koug_NissJyugyo5_Range = Koug_NissJyugyoRange_Array(2) + Koug_NissJyugyoRange_Array(3)
         Koug_NissJyugyo6_Range = Koug_NissJyugyoRange_Array(4) + Koug_NissJyugyoRange_Array(5)
@@ -1131,6 +1172,11 @@ Module ExcelCellsPathModule
         Koug_NissJyugyo9_Range = Koug_NissJyugyoRange_Array(10) + Koug_NissJyugyoRange_Array(11)
         Koug_NissJyugyo10_Range = Koug_NissJyugyoRange_Array(12) + Koug_NissJyugyoRange_Array(13)
         Koug_NissJyugyo11_Range = Koug_NissJyugyoRange_Array(14) + Koug_NissJyugyoRange_Array(15)
+        Koug_NissJyugyo12_Range = Koug_NissJyugyoRange_Array(16) + Koug_NissJyugyoRange_Array(17)
+        Koug_NissJyugyo1_Range = Koug_NissJyugyoRange_Array(18) + Koug_NissJyugyoRange_Array(19)
+        Koug_NissJyugyo2_Range = Koug_NissJyugyoRange_Array(20) + Koug_NissJyugyoRange_Array(21)
+        Koug_NissJyugyo3_Range = Koug_NissJyugyoRange_Array(22) + Koug_NissJyugyoRange_Array(23)
+        Koug_NissJyugyoKei_Range = Koug_NissJyugyoRange_Array(24) + Koug_NissJyugyoRange_Array(25)
 
         Koug_NissSyutei4_Range = Koug_NissSyuteiRange_Array(0) + Koug_NissSyuteiRange_Array(1)
         Koug_NissSyutei5_Range = Koug_NissSyuteiRange_Array(2) + Koug_NissSyuteiRange_Array(3)
@@ -1140,6 +1186,11 @@ Module ExcelCellsPathModule
         Koug_NissSyutei9_Range = Koug_NissSyuteiRange_Array(10) + Koug_NissSyuteiRange_Array(11)
         Koug_NissSyutei10_Range = Koug_NissSyuteiRange_Array(12) + Koug_NissSyuteiRange_Array(13)
         Koug_NissSyutei11_Range = Koug_NissSyuteiRange_Array(14) + Koug_NissSyuteiRange_Array(15)
+        Koug_NissSyutei12_Range = Koug_NissSyuteiRange_Array(16) + Koug_NissSyuteiRange_Array(17)
+        Koug_NissSyutei1_Range = Koug_NissSyuteiRange_Array(18) + Koug_NissSyuteiRange_Array(19)
+        Koug_NissSyutei2_Range = Koug_NissSyuteiRange_Array(20) + Koug_NissSyuteiRange_Array(21)
+        Koug_NissSyutei3_Range = Koug_NissSyuteiRange_Array(22) + Koug_NissSyuteiRange_Array(23)
+        Koug_NissSyuteiKei_Range = Koug_NissSyuteiRange_Array(24) + Koug_NissSyuteiRange_Array(25)
 
         Koug_NissKesseki4_Range = Koug_NissKessekiRange_Array(0) + Koug_NissKessekiRange_Array(1)
         Koug_NissKesseki5_Range = Koug_NissKessekiRange_Array(2) + Koug_NissKessekiRange_Array(3)
@@ -1149,6 +1200,11 @@ Module ExcelCellsPathModule
         Koug_NissKesseki9_Range = Koug_NissKessekiRange_Array(10) + Koug_NissKessekiRange_Array(11)
         Koug_NissKesseki10_Range = Koug_NissKessekiRange_Array(12) + Koug_NissKessekiRange_Array(13)
         Koug_NissKesseki11_Range = Koug_NissKessekiRange_Array(14) + Koug_NissKessekiRange_Array(15)
+        Koug_NissKesseki12_Range = Koug_NissKessekiRange_Array(16) + Koug_NissKessekiRange_Array(17)
+        Koug_NissKesseki1_Range = Koug_NissKessekiRange_Array(18) + Koug_NissKessekiRange_Array(19)
+        Koug_NissKesseki2_Range = Koug_NissKessekiRange_Array(20) + Koug_NissKessekiRange_Array(21)
+        Koug_NissKesseki3_Range = Koug_NissKessekiRange_Array(22) + Koug_NissKessekiRange_Array(23)
+        Koug_NissKessekiKei_Range = Koug_NissKessekiRange_Array(24) + Koug_NissKessekiRange_Array(25)
 
         Koug_NissSyusseki4_Range = Koug_NissSyussekiRange_Array(0) + Koug_NissSyussekiRange_Array(1)
         Koug_NissSyusseki5_Range = Koug_NissSyussekiRange_Array(2) + Koug_NissSyussekiRange_Array(3)
@@ -1158,6 +1214,11 @@ Module ExcelCellsPathModule
         Koug_NissSyusseki9_Range = Koug_NissSyussekiRange_Array(10) + Koug_NissSyussekiRange_Array(11)
         Koug_NissSyusseki10_Range = Koug_NissSyussekiRange_Array(12) + Koug_NissSyussekiRange_Array(13)
         Koug_NissSyusseki11_Range = Koug_NissSyussekiRange_Array(14) + Koug_NissSyussekiRange_Array(15)
+        Koug_NissSyusseki12_Range = Koug_NissSyussekiRange_Array(16) + Koug_NissSyussekiRange_Array(17)
+        Koug_NissSyusseki1_Range = Koug_NissSyussekiRange_Array(18) + Koug_NissSyussekiRange_Array(19)
+        Koug_NissSyusseki2_Range = Koug_NissSyussekiRange_Array(20) + Koug_NissSyussekiRange_Array(21)
+        Koug_NissSyusseki3_Range = Koug_NissSyussekiRange_Array(22) + Koug_NissSyussekiRange_Array(23)
+        Koug_NissSyussekiKei_Range = Koug_NissSyussekiRange_Array(24) + Koug_NissSyussekiRange_Array(25)
     End Sub
     ''' <summary>
     ''' Reads the settings file and replaces every range array with one line each, then rebuilds the

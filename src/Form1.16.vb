@@ -187,6 +187,12 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
+    ''' Shadows Marshal.ReleaseComObject here: like MRComObject, it releases only a real COM object.
+    ''' </summary>
+    Private Shared Sub ReleaseComObject(ByVal objCom As Object)
+        MRComObject(objCom)
+    End Sub
+    ''' <summary>
     ''' Reads sheet 1 and sheet 2 of the workbook into the settings controls. Every COM object is
     ''' released once it is used, because Excel stays running while any reference to it is still
     ''' held.
