@@ -111,7 +111,11 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public ReadOnly Property PageSetup As New PageSetup(Me)
+        Public ReadOnly Property PageSetup As PageSetup
+            Get
+                Return New PageSetup(Me)
+            End Get
+        End Property
 
         ''' <summary>
         ''' Excel's on-screen print preview is not rebuilt: this prints the sheet's non-empty cells,

@@ -58,6 +58,16 @@ Friend Module Harness
         GetType(Control).GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Brings the button's tab to the front, as a user must, and clicks it.</summary>
+    Friend Sub Press(ByVal button As Button)
+        Dim page = button.Parent
+        While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+        button.PerformClick()
+    End Sub
+
     Friend Sub Click(ByVal target As Control, ByVal button As MouseButtons)
         Raise(target, "MouseClick", New MouseEventArgs(button, 1, 1, 1, 0))
     End Sub
