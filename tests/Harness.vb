@@ -17,6 +17,7 @@ Friend Module Harness
     ''' </summary>
     Friend ReadOnly Answers As New Queue(Of Object)
     Private WithEvents Driver As Timer
+    Private ReadOnly Started As New List(Of Form)
 
     Friend Sub Fresh()
         File.Delete(Path.Combine(Here, "個人設定.seia"))
@@ -38,9 +39,21 @@ Friend Module Harness
     ''' <summary>Starts the main window as the program does, after Fresh, and returns it loaded.</summary>
     Friend Function Start() As Form1
         Dim main As New Form1()
+        Started.Add(main)
         main.Show()
         Return main
     End Function
+
+    Friend Sub CloseAll()
+        For Each window In Started.Concat(Application.OpenForms.Cast(Of Form)()).ToList()
+            window.Dispose()
+        Next
+        Started.Clear()
+        Driver.Dispose()
+        Driver = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
 
     Friend Function Workbook(ByVal term As String, ByVal folder As String) As String
         Return Path.Combine(Here, term, folder, folder & ".xls")
@@ -95,3 +108,15 @@ Friend Module Harness
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Disposes every window a test left, and the box driver, so that no finalizer reaches Mono's
+''' display connection after the run.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Harness.CloseAll()
+    End Sub
+End Class

@@ -1,4 +1,5 @@
 Public Class StartTests
+    Inherits FormTest
     <Fact>
     Public Sub StartBringsUpTheMainWindowWithItsSettings()
         Fresh()
@@ -22,6 +23,7 @@ Public Class StartTests
         Dim registration = File.ReadAllLines(Path.Combine(Here, "Setting", "LocSet.seia"))
         Assert.InRange(CInt(registration(0)), 10001, 99998)
         main.Dispose()
+        app.SplashScreen.Dispose()
     End Sub
 
     <Fact>
