@@ -46,13 +46,14 @@ Friend Module Harness
 
     Friend Sub CloseAll()
         For Each window In Started.Concat(Application.OpenForms.Cast(Of Form)()).ToList()
+            ' Mono leaves the main window's tray icon shown after Dispose; its finalizer would then
+            ' reach the display connection after the run has closed it.
+            If TypeOf window Is Form1 Then DirectCast(window, Form1).NotifyIcon1.Visible = False
             window.Dispose()
         Next
         Started.Clear()
         Driver.Dispose()
         Driver = Nothing
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
     End Sub
 
     Friend Function Workbook(ByVal term As String, ByVal folder As String) As String

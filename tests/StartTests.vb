@@ -22,7 +22,6 @@ Public Class StartTests
         Assert.Equal("15", main.Lb_JyuMan9.Text)
         Dim registration = File.ReadAllLines(Path.Combine(Here, "Setting", "LocSet.seia"))
         Assert.InRange(CInt(registration(0)), 10001, 99998)
-        main.Dispose()
         app.SplashScreen.Dispose()
     End Sub
 
