@@ -18,6 +18,8 @@ Friend Module Harness
     Friend ReadOnly Answers As New Queue(Of Object)
     Private WithEvents Driver As Timer
     Private ReadOnly Started As New List(Of Form)
+    ''' <summary>The lesson counts a fresh start of the program has, before any test sets them.</summary>
+    Private ReadOnly Lessons As Integer() = {Setting.JYUGYOU4, Setting.JYUGYOU5, Setting.JYUGYOU6, Setting.JYUGYOU7, Setting.JYUGYOU8, Setting.JYUGYOU9}
 
     Friend Sub Fresh()
         File.Delete(Path.Combine(Here, "個人設定.seia"))
@@ -30,6 +32,8 @@ Friend Module Harness
                 File.Copy(template, target)
             Next
         Next
+        Setting.JYUGYOU4 = Lessons(0) : Setting.JYUGYOU5 = Lessons(1) : Setting.JYUGYOU6 = Lessons(2)
+        Setting.JYUGYOU7 = Lessons(3) : Setting.JYUGYOU8 = Lessons(4) : Setting.JYUGYOU9 = Lessons(5)
         Seen.Clear()
         Answers.Clear()
         If Driver Is Nothing Then Driver = New Timer() With {.Interval = 50}
