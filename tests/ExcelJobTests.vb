@@ -7,8 +7,6 @@ Public Class ExcelJobTests
     End Function
 
     Private Shared Sub FillPupil(ByVal main As Form1)
-        main.NumericUpDown1.Value = 5
-        Press(main.Btn_ResetNissuu)
         main.TextBox1.Text = "佐藤花子"
         main.ComDanJyo.SelectedItem = "女"
         Raise(main.LblSei_Koku1, "DoubleClick", EventArgs.Empty)
@@ -31,28 +29,34 @@ Public Class ExcelJobTests
 
         Dim book = Workbook("前期", folder)
         Assert.True(File.Exists(Path.Combine(Here, "前期", folder, "Backup", folder & ".xls")))
-        Assert.Equal(5.0, Cell(book, 1, "A8"))
-        Assert.Equal("佐藤花子", Cell(book, 1, "B8"))
-        Assert.Equal("A", Cell(book, 1, "C8"))
-        Assert.Equal("女", Cell(book, 1, "CC8"))
-        Assert.Equal("佐藤花子", Cell(book, 2, "B14"))
-        Assert.Equal("佐藤花子", Cell(book, 7, nameCell))
-        Assert.Equal("A", Cell(book, 7, koku1Cell))
-        Assert.Equal("よくがんばりました。", Cell(book, 7, commentCell))
-        Assert.Equal(75.0, Cell(book, 7, lessonTotalCell))
-        Assert.Equal(1.0, Cell(book, 7, absentTotalCell))
+        Assert.Equal(1.0, Cell(book, 1, "A4"))
+        Assert.Equal("佐藤花子", Cell(book, 1, "B4"))
+        Assert.Equal("A", Cell(book, 1, "C4"))
+        Assert.Equal("女", Cell(book, 1, "CC4"))
+        Assert.Equal("佐藤花子", Cell(book, 2, "B10"))
+        Assert.Equal("佐藤花子", Cell(book, 3, nameCell))
+        Assert.Equal("A", Cell(book, 3, koku1Cell))
+        Assert.Equal("よくがんばりました。", Cell(book, 3, commentCell))
+        Assert.Equal(75.0, Cell(book, 3, lessonTotalCell))
+        Assert.Equal(1.0, Cell(book, 3, absentTotalCell))
         Dim app As New Microsoft.Office.Interop.Excel.Application()
-        Assert.Equal(app.CentimetersToPoints(1), app.Workbooks.Open(book).Worksheets(7).PageSetup.TopMargin, 3)
+        Assert.Equal(app.CentimetersToPoints(1), app.Workbooks.Open(book).Worksheets(3).PageSetup.TopMargin, 3)
 
+        Answers.Enqueue(DialogResult.Yes)
         main = StartWith(grade, "前期")
-        main.NumericUpDown1.Value = 5
         Assert.Equal("佐藤花子", main.TextBox1.Text)
         Assert.Equal("女", main.ComDanJyo.SelectedItem)
         Assert.Equal("A", main.LblSei_Koku1.Text)
         Assert.True(main.ChBox_Kou2.Checked)
         Assert.Equal("よくがんばりました。", main.TxtBox_KouSyo.Text)
         Assert.Equal("1", main.Lb_KesMan4.Text)
-        main.Dispose()
+        main.NumericUpDown1.Value = 2
+        Assert.Equal("", main.TextBox1.Text)
+        main.NumericUpDown1.Value = 1
+        Assert.Equal("佐藤花子", main.TextBox1.Text)
+        main.TxtBox_KouSyo.Text = ""
+        main.開くToolStripMenuItem.PerformClick()
+        Assert.Equal("よくがんばりました。", main.TxtBox_KouSyo.Text)
     End Sub
 
     <Fact>
@@ -63,18 +67,16 @@ Public Class ExcelJobTests
         Press(main.Btn_Save)
         main.Dispose()
         main = StartWith(1, "後期")
-        main.NumericUpDown1.Value = 5
-        Press(main.Btn_ResetNissuu)
         main.TextBox1.Text = "佐藤花子"
-        Press(main.Btn_Save)
+        main.保存ToolStripMenuItem.PerformClick()
         main.Dispose()
 
         Dim book = Workbook("後期", "低学年")
-        Assert.Equal("後期", Cell(book, 7, "G2"))
-        Assert.Equal(10.0, Cell(book, 7, "F49"))
-        Assert.Equal(1.0, Cell(book, 7, "F51"))
-        Assert.Equal(10.0, Cell(book, 7, "O49"))
-        Assert.Equal(150.0, Cell(book, 7, "V49"))
+        Assert.Equal("後期", Cell(book, 3, "G2"))
+        Assert.Equal(10.0, Cell(book, 3, "F49"))
+        Assert.Equal(1.0, Cell(book, 3, "F51"))
+        Assert.Equal(10.0, Cell(book, 3, "O49"))
+        Assert.Equal(150.0, Cell(book, 3, "V49"))
     End Sub
 
     <Fact>
@@ -113,7 +115,6 @@ Public Class ExcelJobTests
     Public Sub PreviewShowsTheCommentsWithoutSaving()
         Fresh()
         Dim main = StartWith(1, "前期")
-        main.NumericUpDown1.Value = 5
         main.TxtBox_TokuSyo.Text = "係の仕事"
         Dim before = File.ReadAllBytes(Workbook("前期", "低学年"))
         Dim printed As New StringWriter()

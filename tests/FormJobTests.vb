@@ -196,4 +196,21 @@ Public Class FormJobTests
             My.MySettings.Default.Save()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub InformationHelpAndQuitMenus()
+        Fresh()
+        Dim main = Start()
+        main.情報ToolStripMenuItem1.PerformClick()
+        Assert.Contains(Seen, Function(s) s.Contains("3.32.0　2011年"))
+        Answers.Enqueue(DialogResult.OK)
+        main.使い方ToolStripMenuItem.PerformClick()
+        Assert.Equal(7, main.TabControl1.SelectedIndex)
+        Answers.Enqueue(DialogResult.No)
+        main.終了ToolStripMenuItem.PerformClick()
+        Assert.True(main.Visible)
+        Answers.Enqueue(DialogResult.Yes)
+        main.終了ToolStripMenuItem.PerformClick()
+        Assert.False(main.Visible)
+    End Sub
 End Class
