@@ -218,8 +218,12 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
             Set(ByVal v As Object)
                 Dim text As String = CStr(v)
+                If Not text.StartsWith("=") Then
+                    Value = text
+                    Return
+                End If
                 For Each c As ICell In AllCells()
-                    If text.StartsWith("=") Then c.SetCellFormula(text.Substring(1)) Else Value = text
+                    c.SetCellFormula(text.Substring(1))
                 Next
             End Set
         End Property
