@@ -41,8 +41,8 @@ Module ExcelCellsPathModule
     ''' <summary>
     ''' Joined form of Teig_KihonRange_Array. Pair 0, "B" and "2", gives "B2". These initial strings
     ''' stay in force whenever no settings file exists, because Teig_ArrayToRange only runs after a
-    ''' load. Keep each one equal to its pair in the array above, or the app will use different
-    ''' cells depending on whether the file is present.
+    ''' load or an OK in RangeSetForm. Keep each one equal to its pair in the array above, or the
+    ''' app will use different cells depending on whether the file is present.
     ''' </summary>
     Friend Teig_NenCell_Range As String = "B2"
     Friend Teig_GakkiCell_Range As String = "G2"
