@@ -12,8 +12,7 @@ Public Class CellLayoutTests
     <Fact>
     Public Sub EditedCellsAreSavedLoadedAtStartAndUsedBySave()
         Fresh()
-        File.WriteAllLines(Path.Combine(Here, "個人設定.seia"), {"23", "山田", "1", "2", "後期", "10", "11", "12", "13", "14", "15"})
-        Dim main = Start()
+        Dim main = StartWith(1, "後期")
         Dim editor = OpenEditor()
         Assert.Equal("S", editor.Teig_ComKihon_6.SelectedItem)
         Assert.Equal(2D, editor.Teig_NumKihon_6.Value)

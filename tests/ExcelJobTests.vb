@@ -1,10 +1,6 @@
 ''' <summary>Jobs 5-8: save, load, class settings and preview, through the Excel stand-in.</summary>
 Public Class ExcelJobTests
     Inherits FormTest
-    Private Shared Function StartWith(ByVal grade As Integer, ByVal term As String) As Form1
-        File.WriteAllLines(Path.Combine(Here, "個人設定.seia"), {"23", "山田", CStr(grade), "2", term, "10", "11", "12", "13", "14", "15"})
-        Return Start()
-    End Function
 
     Private Shared Sub FillPupil(ByVal main As Form1)
         main.TextBox1.Text = "佐藤花子"

@@ -26,8 +26,9 @@ Friend Module Harness
         If Directory.Exists(Path.Combine(Here, "Setting")) Then Directory.Delete(Path.Combine(Here, "Setting"), True)
         For Each term In {"前期", "後期"}
             If Directory.Exists(Path.Combine(Here, term)) Then Directory.Delete(Path.Combine(Here, term), True)
-            For Each template In Directory.GetFiles(Path.Combine(Here, "templates", term), "*.xls", SearchOption.AllDirectories)
-                Dim target = Path.Combine(Here, term, template.Substring(Path.Combine(Here, "templates", term).Length + 1))
+            Dim templates = Path.Combine(Here, "templates", term)
+            For Each template In Directory.GetFiles(templates, "*.xls", SearchOption.AllDirectories)
+                Dim target = Path.Combine(Here, term, template.Substring(templates.Length + 1))
                 Directory.CreateDirectory(Path.GetDirectoryName(target))
                 File.Copy(template, target)
             Next
@@ -46,6 +47,11 @@ Friend Module Harness
         Started.Add(main)
         main.Show()
         Return main
+    End Function
+
+    Friend Function StartWith(ByVal grade As Integer, ByVal term As String) As Form1
+        File.WriteAllLines(Path.Combine(Here, "個人設定.seia"), {"23", "山田", CStr(grade), "2", term, "10", "11", "12", "13", "14", "15"})
+        Return Start()
     End Function
 
     Friend Sub CloseAll()
