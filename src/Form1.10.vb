@@ -12,35 +12,36 @@ Partial Public Class Form1
 
         'Excelアプリケーションオブジェクトの変数宣言とインスタンス化
         Dim exlAPP As Excel.Application   'Excelアプリケーション取得
-        ' Each call creates its own Excel application object and, on the normal path, quits it
-        ' before returning. Nothing is kept open between calls.
+        ' Each call creates its own Excel application object and quits it before returning, also
+        ' when a read fails. Nothing is kept open between calls.
         exlAPP = CreateObject("Excel.Application")
+        Dim exlBOOK As Excel.Workbook = Nothing
+        Dim exlBOOKS As Excel.Workbooks = Nothing
+        Dim exlSheet As Excel.Worksheet = Nothing
+        Dim exlCells As Excel.Range = Nothing
+        Try
 
         'Excelの可視/不可視の選択
         exlAPP.Visible = Exl_Visible
 
         'ブックオブジェクトの変数宣言とインスタンス化
-        Dim exlBOOK As Excel.Workbook
         ' Workbooks is kept in its own variable instead of chaining exlAPP.Workbooks.Open. That
         ' way this collection object can also be handed to MRComObject at the end.
-        Dim exlBOOKS As Excel.Workbooks
         exlBOOKS = exlAPP.Workbooks
 
         'ワークブックを開く(=エクセルファイルを開く)
         exlBOOK = exlBOOKS.Open(Exl_FilePath)
 
         'シートを開く
-        Dim exlSheet As Excel.Worksheet
         ' R is a 1-based index into the book's Worksheets collection. An index outside 1 to the
-        ' sheet count raises an error here. This method catches nothing, so the Close and Quit
-        ' steps at the end are then not reached.
+        ' sheet count raises an error here. This method catches nothing; the Finally block below
+        ' still closes the book and quits Excel before the error reaches the caller.
         exlSheet = exlBOOK.Worksheets(R)
 
         'アラートを非表示にする
         exlAPP.DisplayAlerts = False
 
         'セルオブジェクトの変数宣言とインスタンス化
-        Dim exlCells As Excel.Range
         exlCells = exlSheet.Cells
         ' The same variable is reused for every cell. Each range is passed to MRComObject right
         ' after its value is read, before the variable is pointed at the next cell.
@@ -293,17 +294,21 @@ Partial Public Class Form1
             ' closed and Excel still quit below.
             MsgBox("Error!" & vbCrLf & "[個人シート学年設定エラー:0006]", MsgBoxStyle.Exclamation, "Error!")
         End If
+        Finally
         '解放処理
+        MRComObject(exlCells, False)                                                'セル・オブジェクトの解放
         MRComObject(exlSheet, False)                                                'シート・オブジェクトの解放
 
         'ワークブック：閉じる
+        If exlBOOK IsNot Nothing Then
         exlBOOK.Close()                                                             'ブックを閉じる
         ' DisplayAlerts was set to False above, so this Close runs without Excel asking whether to
         ' save changes.
         MRComObject(exlBOOK, False)                                                 '「COMオブジェクト」を開放
+        End If
         ' Passed on only after the book from this collection is closed. The application object
-        ' comes last, after Quit, so the order runs from child to parent: sheet, book, Workbooks,
-        ' application.
+        ' comes last, after Quit, so the order runs from child to parent: cells, sheet, book,
+        ' Workbooks, application.
         MRComObject(exlBOOKS, False)                                                '「COMオブジェクト」を開放
 
         'アラートを表示する
@@ -314,6 +319,7 @@ Partial Public Class Form1
         ' Quit comes after the book is closed and alerts are turned back on. With no book left
         ' open, Quit has nothing to prompt about.
         MRComObject(exlAPP, False)                                                  '「COMオブジェクト」を開放
+        End Try
 
     End Sub                                                                         'Excel読込 単一読込終了
 
