@@ -315,9 +315,8 @@ Partial Public Class Form1
                 Rng = .Item(Row_S, M)
                 With Rng
                     ' An empty cell gives 0 here, a fraction is rounded to even (2.5 becomes 2)
-                    ' and any non-numeric text throws InvalidCastException, which stops the load
-                    ' partway through the form.
-                    Myarray(Name).Text = CInt(.Value)
+                    ' and any non-numeric text also gives 0.
+                    Myarray(Name).Text = If(IsNumeric(.Value), CInt(.Value), 0)
                 End With
                 MRComObject(Rng, False)
             Next
@@ -330,7 +329,7 @@ Partial Public Class Form1
                 M = i + 62
                 Rng = .Item(Row_S, M)
                 With Rng
-                    Myarray(Name).Text = CInt(.Value)
+                    Myarray(Name).Text = If(IsNumeric(.Value), CInt(.Value), 0)
                 End With
                 MRComObject(Rng, False)
             Next
@@ -344,7 +343,7 @@ Partial Public Class Form1
                 M = i + 68
                 Rng = .Item(Row_S, M)
                 With Rng
-                    Myarray(Name).Text = CInt(.Value)
+                    Myarray(Name).Text = If(IsNumeric(.Value), CInt(.Value), 0)
                 End With
                 MRComObject(Rng, False)
             Next
@@ -356,7 +355,7 @@ Partial Public Class Form1
                 M = i + 74
                 Rng = .Item(Row_S, M)
                 With Rng
-                    Myarray(Name).Text = CInt(.Value)
+                    Myarray(Name).Text = If(IsNumeric(.Value), CInt(.Value), 0)
                 End With
                 MRComObject(Rng, False)
             Next

@@ -56,6 +56,22 @@ Public Class ExcelJobTests
     End Sub
 
     <Fact>
+    Public Sub LoadTakesTextInADayCountAsZeroAndGoesOn()
+        Fresh()
+        Dim app As New Microsoft.Office.Interop.Excel.Application()
+        Dim book = app.Workbooks.Open(Workbook("前期", "低学年"))
+        book.Worksheets(1).Range("BE4").Value = "-"
+        book.Worksheets(1).Range("CB4").Value = 7
+        book.Save()
+
+        Answers.Enqueue(DialogResult.Yes)
+        Dim main = StartWith(1, "前期")
+        Assert.Equal("0", main.Lb_JyuMan4.Text)
+        Assert.Equal("7", main.Lb_SyuMan9.Text)
+        Assert.DoesNotContain(Seen, Function(box) box.Contains("エラー"))
+    End Sub
+
+    <Fact>
     Public Sub SecondTermSaveCarriesTheFirstTermAttendance()
         Fresh()
         Dim main = StartWith(1, "前期")
