@@ -15,11 +15,11 @@ Partial Public Class Form1
         ' CreateObject starts its own Excel instance, which stays hidden and is ended by Quit at
         ' the bottom.
         Dim xlApp As Excel.Application = CreateObject("Excel.Application")
-        Dim xlWorkBooks As Excel.Workbooks
-        Dim xlWorkBook As Excel.Workbook
-        Dim Source_xlWorkSheet As Excel.Worksheet
-        Dim xlCells As Excel.Range
-        Dim xlCell As Excel.Range
+        Dim xlWorkBooks As Excel.Workbooks = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
+        Dim Source_xlWorkSheet As Excel.Worksheet = Nothing
+        Dim xlCells As Excel.Range = Nothing
+        Dim xlCell As Excel.Range = Nothing
 
         Dim RecordCount As Integer          'レコード数、レコード終了行番号
         Dim i As Integer                    'ループ変数
@@ -27,6 +27,7 @@ Partial Public Class Form1
         'Excel非表示
         xlApp.Visible = False
 
+        Try
         'Excelブック open
         xlWorkBooks = xlApp.Workbooks
         xlWorkBook = xlWorkBooks.Open(FilePath)
@@ -652,17 +653,27 @@ ExcelClose:
         xlWorkBook.Save()
         xlWorkBook.Close()
 
-        ' Alerts are restored before Quit.
+        ' Alerts are restored before Quit, unless an error occurred; then they stay off so that
+        ' Quit closes the workbook without a prompt.
         xlApp.DisplayAlerts = True
+        Catch
+            xlApp.DisplayAlerts = False
+            Throw
+        Finally
 
-        ' The references go to MRComObject only after Quit, in order: workbook, workbooks
+        ' The references go to MRComObject only after Quit, in order: cell, cells, sheet (still
+        ' held when a check jumped to ExcelClose or an error occurred), workbook, workbooks
         ' collection, then application.
         xlApp.Quit()
 
         'COM後始末
+        MRComObject(Of Excel.Range)(xlCell, False)
+        MRComObject(Of Excel.Range)(xlCells, False)
+        MRComObject(Of Excel.Worksheet)(Source_xlWorkSheet, False)
         MRComObject(Of Excel.Workbook)(xlWorkBook, False)
         MRComObject(Of Excel.Workbooks)(xlWorkBooks, False)
         MRComObject(Of Excel.Application)(xlApp, False)
+        End Try
 
     End Sub
 
