@@ -12,13 +12,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' Saves the class settings as one value per line, in this order: year, teacher, grade, class,
     ''' term (前期 or 後期), then the six monthly lesson counts. Any other order breaks the file layout.
-    ''' The writer overwrites the file instead of appending, and it is opened before the Try.
+    ''' The writer overwrites the file instead of appending, and it is opened inside the Try.
     ''' </summary>
     Private Sub SettingFile_Write()
         'ファイル書込場所
-        Dim SettingWrite As New StreamWriter(Application.StartupPath & "\個人設定.seia", False)
+        Dim SettingWrite As StreamWriter = Nothing
         '通常処理 / エラー処理
         Try
+            SettingWrite = New StreamWriter(Application.StartupPath & "\個人設定.seia", False)
             'ファイル書込変数データ作成
 
             Dim ZenkiKoukiStr As String
@@ -73,6 +74,7 @@ Partial Public Class Form1
             ' The writer is closed before the delete so the file is no longer held open. The
             ' exception is not passed on, so the caller sees no error and a missing file is the
             ' only sign of failure.
+            If SettingWrite Is Nothing Then Return
             SettingWrite.Close()
             If System.IO.File.Exists(Application.StartupPath & "\個人設定.seia") Then
                 System.IO.File.Delete(Application.StartupPath & "\個人設定.seia")
@@ -210,6 +212,7 @@ Partial Public Class Form1
         Dim EX As Microsoft.Office.Interop.Excel.Application
         ' Excel is started through late binding, so the installed Excel version is used.
         EX = CreateObject("Excel.Application")
+        Try
         'Excel可視設定
         EX.Visible = Exl_Visible
         'ブックを開く
@@ -338,10 +341,12 @@ Partial Public Class Form1
 
         EX.DisplayAlerts = True
 
+        Finally
         '呼び出したApplicationの終了処理
         EX.Quit()
         ' After Quit, releasing the last reference lets the Excel process end.
         ReleaseComObject(EX)
+        End Try
 
     End Sub
 
