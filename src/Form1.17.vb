@@ -201,6 +201,7 @@ Partial Public Class Form1
         ' changed.
         ss.Owner = Me
         ss.ShowDialog()
+        ss.Dispose()
     End Sub
 
 End Class
