@@ -10,6 +10,10 @@ Partial Public Class Form1
         Pform.Owner = Me
         Pform.Show()  '別フォームを表示
         Dim PB As ProgressBar = Pform.ProgressBar1
+        Dim App As Excel.Application = Nothing
+        Dim Book As Excel.Workbook = Nothing
+        Dim Sheet As Excel.Worksheet = Nothing
+        Dim Books As Excel.Workbooks = Nothing
 
         Try
 
@@ -33,7 +37,7 @@ Partial Public Class Form1
             成績評価アプリケーション.Setting.Save_Backup(GakkiFolderName, SaveFolderName, ExcelFileName)
 
             Dim Inpt_RowNum As Integer
-            If (0 < Convert.ToInt32(NumericUpDown1.Value)) < 41 Then
+            If 0 < Convert.ToInt32(NumericUpDown1.Value) And Convert.ToInt32(NumericUpDown1.Value) < 41 Then
                 Inpt_RowNum = Convert.ToInt32(NumericUpDown1.Value)
             Else
                 If Convert.ToInt32(NumericUpDown1.Value) >= 41 Then
@@ -60,12 +64,8 @@ Partial Public Class Form1
             '-----------------------------------------------------
             'Excel操作開始　ファイル指定
             '-----------------------------------------------------
-            Dim App As Excel.Application
-            Dim Book As Excel.Workbook
-            Dim Sheet As Excel.Worksheet
-            Dim Books As Excel.Workbooks
-            ' A new Excel instance is started for each save. Both the success path and the
-            ' grade-error branch close the book and call Quit.
+            ' A new Excel instance is started for each save. The success path, the grade-error
+            ' branch and the Catch below close the book and call Quit.
             App = CreateObject("Excel.Application")
             App.Visible = Exl_Visible   'Excel表示の有無
             Books = App.Workbooks
@@ -131,6 +131,15 @@ Partial Public Class Form1
                 NotifyIcon1.ShowBalloonTip(50)
             End With
         Catch ex As Exception
+            If App IsNot Nothing Then
+                App.DisplayAlerts = False
+                MRComObject(Sheet, False)
+                If Book IsNot Nothing Then Book.Close(False)
+                MRComObject(Book, False)
+                MRComObject(Books, False)
+                App.Quit()
+                MRComObject(App, False)
+            End If
             MsgBox("Error!" & vbCrLf & "書込エラー[Z:0010]" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Error!")
         Finally
             ' Finally runs on success and on failure, so the progress window closes and the cursor

@@ -59,8 +59,8 @@ Namespace Microsoft.Office.Interop.Excel
             End Using
         End Sub
 
-        ''' <summary>Drops whatever was not saved.</summary>
-        Public Sub Close()
+        ''' <summary>Drops whatever was not saved; no prompt is shown, so SaveChanges is not asked for.</summary>
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
 
         ''' <summary>One cell style per font name, since an .xls holds only about 4,000 styles.</summary>
