@@ -468,21 +468,27 @@ Partial Public Class Form1
             'マクロ記録によるもの 追加分
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki4_Range)
             Range.Value = Me.Lb_SyuMan4.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki5_Range)
             Range.Value = Me.Lb_SyuMan5.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki6_Range)
             Range.Value = Me.Lb_SyuMan6.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki7_Range)
             Range.Value = Me.Lb_SyuMan7.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki8_Range)
             Range.Value = Me.Lb_SyuMan8.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyusseki9_Range)
             Range.Value = Me.Lb_SyuMan9.Text
+            Call MRComObject(Range, False)
 
             Range = Sheet.Range(ExcelCellsPathModule.Koug_NissSyussekiKei_Range)
             ' This is the same April-to-March span, applied to the attendance row.
