@@ -6,6 +6,8 @@ Partial Class RangeSetForm
         '
         'Chug_ComToku_3
         '
+        Me.Chug_ComToku_3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Chug_ComToku_3.FormattingEnabled = True
         Me.Chug_ComToku_3.Items.AddRange(New Object() {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z", "AA", "AB", "AC", "AD", "AE", "AF", "AG", "AH", "AI", "AJ", "AK", "AL", "AM", "AN", "AO", "AP", "AQ", "AR", "AS", "AT", "AU", "AV", "AW", "AX", "AY", "AZ", "BA"})
         Me.Chug_ComToku_3.Location = New System.Drawing.Point(71, 64)
         Me.Chug_ComToku_3.Name = "Chug_ComToku_3"
