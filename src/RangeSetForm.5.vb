@@ -61,7 +61,7 @@ Partial Public Class RangeSetForm
         ' If the file is missing, the arrays keep their current values and the controls below are
         ' still filled from them.
         If System.IO.File.Exists(Application.StartupPath & "\Setting\CellSetting.seia") = True Then
-            Dim sr As New System.IO.StreamReader(Application.StartupPath & "\Setting\CellSetting.seia")
+            Using sr As New System.IO.StreamReader(Application.StartupPath & "\Setting\CellSetting.seia")
 
             ' The file is read by position: 14 lower, 15 middle, then 16 upper school lines, 45 in
             ' all. Adding or reordering a line means changing this sequence and the save side
@@ -116,6 +116,7 @@ Partial Public Class RangeSetForm
             Koug_NissKessekiRange_Array = ReadLineToArray(sr.ReadLine).Clone
             Koug_NissSyussekiRange_Array = ReadLineToArray(sr.ReadLine).Clone
             sr.Close()
+            End Using
             Teig_ArrayToRange()
             Chug_ArrayToRange()
             Koug_ArrayToRange()
