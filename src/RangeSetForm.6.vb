@@ -11,15 +11,15 @@ Partial Public Class RangeSetForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub Button_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OK.Click
-        ' If writing the settings throws, the completion message is skipped and the form still
-        ' closes.
+        ' If writing the settings throws, its error is shown in place of the completion message,
+        ' and the form still closes.
         Try
 
             CellSetting_Write()
 
             System.Windows.Forms.MessageBox.Show("設定完了！", Setting.App_Ver_sub, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Setting.App_Ver_sub, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         '後片付け
