@@ -1231,7 +1231,7 @@ Module ExcelCellsPathModule
         ' file is therefore looked up in the Setting folder beside the program.
         If System.IO.File.Exists(Application.StartupPath + "\Setting\CellSetting.seia") = True Then
             '内容があればロード
-            Dim TextReader As New System.IO.StreamReader(Application.StartupPath + "\Setting\CellSetting.seia")
+            Using TextReader As New System.IO.StreamReader(Application.StartupPath + "\Setting\CellSetting.seia")
             Dim linedata As String
             'First Line はTeig_KihonRange_Array()
             linedata = TextReader.ReadLine
@@ -1425,6 +1425,7 @@ Module ExcelCellsPathModule
 
             '追加 R2.6
             TextReader.Close()
+            End Using
             '******************************************************
             'Rangeの再定義
             '      1.Arrayから
