@@ -19,13 +19,13 @@ Partial Public Class Form1
         '処理中のカーソルをビジー状態（砂時計やフラスコなど）にする
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Sagyou.Visible = True
+        Dim xlApp As Excel.Application = Nothing '---------------------------------------------------Excelアプリケーション起動
+        Dim xlbk As Excel.Workbook = Nothing '---------------------------------------------------------ワーク・ブック
+        Dim xlbks As Excel.Workbooks = Nothing '-------------------------------------------------------ワークブックの集合（開いているブックの数だけ存在
+        Dim xlSht1 As Excel.Worksheet = Nothing '-------------------------------------------------------ワーク・シート
         Try
             ' When unchecked nothing is read, but the progress window still opens and closes.
             If CheckBox1.Checked = True Then
-                Dim xlApp As Excel.Application '---------------------------------------------------Excelアプリケーション起動
-                Dim xlbk As Excel.Workbook '---------------------------------------------------------ワーク・ブック
-                Dim xlbks As Excel.Workbooks '-------------------------------------------------------ワークブックの集合（開いているブックの数だけ存在
-                Dim xlSht1 As Excel.Worksheet '-------------------------------------------------------ワーク・シート
                 Dim Exl_FileName As String
                 Dim Exl_FolderName As String
                 Dim GakkiFolderName As String
@@ -78,6 +78,16 @@ Partial Public Class Form1
 
             End If
         Catch ex As Exception
+            ' A failed open or read still ends the hidden Excel: alerts off, so Quit closes the
+            ' book without asking.
+            If xlApp IsNot Nothing Then
+                xlApp.DisplayAlerts = False
+                MRComObject(xlSht1, False)
+                MRComObject(xlbk, False)
+                MRComObject(xlbks, False)
+                xlApp.Quit()
+                MRComObject(xlApp, False)
+            End If
             MsgBox("エラー！" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error!")
         Finally
             ' Runs on success and on failure, so the cursor, label, bar and window are always
