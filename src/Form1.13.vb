@@ -423,11 +423,11 @@ Partial Public Class Form1
         Try
             ' Convert.ToInt32 rounds a fractional Decimal to the nearest even integer rather than
             ' truncating it.
-            Dim Gakki = Convert.ToInt32(NumericUpDown1.Value)
-            ' The form is cleared before the term is loaded, so no value from the previously shown
-            ' term is left in fields the load does not fill.
+            Dim Syuban = Convert.ToInt32(NumericUpDown1.Value)
+            ' The form is cleared before the pupil is loaded, so no value from the previously shown
+            ' pupil is left in fields the load does not fill.
             Syokika()
-            SeisekiYomikomi(Gakki)
+            SeisekiYomikomi(Syuban)
         Catch ex As Exception
             MsgBox("Error!" _
            & vbCrLf _

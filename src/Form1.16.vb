@@ -469,8 +469,8 @@ Partial Public Class Form1
                 If MessageBox.Show(Gak_nin.Text & "データを読み込みますか？", Setting.App_Ver, MessageBoxButtons.YesNo, _
                 MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, _
                 MessageBoxOptions.DefaultDesktopOnly, False) = Windows.Forms.DialogResult.Yes Then
-                    Dim KekkaToushu As Integer = NumericUpDown1.Value
-                    SeisekiYomikomi(KekkaToushu)
+                    Dim Syuban As Integer = NumericUpDown1.Value
+                    SeisekiYomikomi(Syuban)
                 End If
             End If
         Catch ex As Exception

@@ -162,12 +162,12 @@ Partial Public Class Form1
 
     Private Sub 開くToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem.Click
 
-        ' The year comes from the spinner as it is now, so Open loads whatever year is currently
-        ' shown, not the last one saved. CInt rounds the Decimal, and the control's Minimum and
-        ' Maximum keep it within Integer range.
-        Dim Nennnn As Integer = CInt(Me.NumericUpDown1.Value)
+        ' The attendance number comes from the spinner as it is now, so Open loads whichever pupil
+        ' is currently shown, not the last one saved. CInt rounds the Decimal, and the control's
+        ' Minimum and Maximum keep it within Integer range.
+        Dim Syuban As Integer = CInt(Me.NumericUpDown1.Value)
 
-        SeisekiYomikomi(Nennnn)
+        SeisekiYomikomi(Syuban)
 
     End Sub
 #End Region
