@@ -372,18 +372,18 @@ BBB:
     Private Sub Btn_Setting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Setting.Click
         ' The window is owned by this form so it stays in front. Finally closes it on every exit
         ' path.
-        Dim puri As New ProgressWindow
-        puri.Owner = Me
-        puri.Show()
+        Dim Pform As New ProgressWindow
+        Pform.Owner = Me
+        Pform.Show()
 
         Try
             Dim CELL_FILE_PATH, folder As String
             Dim MOTO_FILE As String
             Dim z As String
             Dim GakunenInt As Integer
-            Dim CårAsWin As ProgressBar
+            Dim PB As ProgressBar
 
-            CårAsWin = puri.ProgressBar1
+            PB = Pform.ProgressBar1
             Me.Cursor = Cursors.WaitCursor
             Sagyou.Visible = True
 
@@ -442,7 +442,7 @@ BBB:
 
             ' The work runs on the UI thread, so each bar is refreshed by hand to repaint before
             ' the handler returns.
-            ProgBar1.Value = 5 : ProgBar1.Refresh() : CårAsWin.Value = 5 : CårAsWin.Refresh() 'BAR5
+            ProgBar1.Value = 5 : ProgBar1.Refresh() : PB.Value = 5 : PB.Refresh() 'BAR5
 
             成績評価アプリケーション.Setting.JYUGYOU4 = Txt_SetMan4.Value
             成績評価アプリケーション.Setting.JYUGYOU5 = Txt_SetMan5.Value
@@ -451,7 +451,7 @@ BBB:
             成績評価アプリケーション.Setting.JYUGYOU8 = Txt_SetMan8.Value
             成績評価アプリケーション.Setting.JYUGYOU9 = Txt_SetMan9.Value
 
-            ProgBar1.Value = 10 : ProgBar1.Refresh() : CårAsWin.Value = 10 : CårAsWin.Refresh() 'BAR10
+            ProgBar1.Value = 10 : ProgBar1.Refresh() : PB.Value = 10 : PB.Refresh() 'BAR10
 
             MOTO_FILE = Exl_FileNameHantei()
             folder = Exl_FolderNameHantei()
@@ -462,13 +462,13 @@ BBB:
                 成績評価アプリケーション.Setting.Save_Backup(z, folder, MOTO_FILE)
                 ' The backup runs first. If it throws, the workbook is not written, and the error
                 ' is reported here rather than ending the handler.
-                Call Btn_Setting_ExcelWrite(CELL_FILE_PATH, GakunenInt, CårAsWin)
+                Call Btn_Setting_ExcelWrite(CELL_FILE_PATH, GakunenInt, PB)
             Catch ex As Exception
                 MsgBox("Error! " & CELL_FILE_PATH & "に設定データを書き込むことが出来ません。" & vbCrLf & "詳細：" & ex.Message, MsgBoxStyle.Critical, Nothing)
             End Try
 ' Both the normal path and the invalid-grade jump arrive here.
 BBB:
-            ProgBar1.Value = 100 : ProgBar1.Refresh() : CårAsWin.Value = 100 : CårAsWin.Refresh() 'BAR100
+            ProgBar1.Value = 100 : ProgBar1.Refresh() : PB.Value = 100 : PB.Refresh() 'BAR100
             Call ResetNissuuLbl()
             'FileWrite
             Call SettingFile_Write()
@@ -480,7 +480,7 @@ BBB:
         Finally
             ' Finally always resets the progress display and cursor, whatever path was taken
             ' through the Try.
-            puri.Close()
+            Pform.Close()
             Sagyou.Visible = False
             ChBox_PageSet.Checked = False
             ProgBar1.Value = 0

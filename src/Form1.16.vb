@@ -121,14 +121,14 @@ Partial Public Class Form1
     Private Sub Setting_LoadBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadBtn.Click
 
 
-        Dim FlyingWinx As New ProgressWindow
+        Dim Pform As New ProgressWindow
         Dim PB As ProgressBar
         ' マウスカーソルをビジー状態のカーソルに変更
         Me.Cursor = Cursors.WaitCursor
-        FlyingWinx.Owner = Me
-        FlyingWinx.Show()
+        Pform.Owner = Me
+        Pform.Show()
 
-        PB = FlyingWinx.ProgressBar1
+        PB = Pform.ProgressBar1
 
         Try
             Sagyou.Visible = True
@@ -182,7 +182,7 @@ Partial Public Class Form1
         Finally
             ' The progress window, the cursor and the busy marker are restored on every path,
             ' including Cancel and errors.
-            FlyingWinx.Close()
+            Pform.Close()
             Me.Cursor = Cursors.Default
             Sagyou.Visible = False
         End Try
