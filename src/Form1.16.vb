@@ -616,9 +616,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 全てクリアToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 全てクリアToolStripMenuItem.Click
-        Dim KRaA As MsgBoxResult = MsgBox(" 現在入力されている情報を消去しますか？" & vbCrLf & _
+        Dim Ret As MsgBoxResult = MsgBox(" 現在入力されている情報を消去しますか？" & vbCrLf & _
                                    "既に書き出されているデータは削除されません。", MsgBoxStyle.YesNo, Setting.App_Ver)
-        If KRaA = MsgBoxResult.Yes Then
+        If Ret = MsgBoxResult.Yes Then
             ' This clears only the form. Data already written out is kept, as the prompt says.
             Syokika()
         End If
