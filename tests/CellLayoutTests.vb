@@ -1,4 +1,4 @@
-''' <summary>Job 12: the cell layout editor, opened directly since the registration check guards its menu.</summary>
+''' <summary>The cell layout editor, opened directly since the registration check guards its menu.</summary>
 Public Class CellLayoutTests
     Inherits FormTest
     Private Shared ReadOnly CellFile As String = Path.Combine(Here, "Setting", "CellSetting.seia")

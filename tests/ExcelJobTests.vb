@@ -1,4 +1,4 @@
-''' <summary>Jobs 5-8: save, load, class settings and preview, through the Excel stand-in.</summary>
+''' <summary>Save, load, class settings and preview, through the Excel stand-in.</summary>
 Public Class ExcelJobTests
     Inherits FormTest
 

@@ -1,4 +1,7 @@
-''' <summary>Jobs 2-4 and 9-11 on the forms themselves, driven as a user drives them.</summary>
+''' <summary>
+''' Grades, attendance, comments, clearing, menus and registration on the forms themselves, driven
+''' as a user drives them.
+''' </summary>
 Public Class FormJobTests
     Inherits FormTest
 
