@@ -37,7 +37,7 @@ Public NotInheritable Class SplashScreen1
 
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ApplicationTitle.MouseMove, DetailsLayoutPanel.MouseMove, MainLayoutPanel.MouseMove, Copyright.MouseMove, Version.MouseMove
+    Private Sub SplashScreen1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ApplicationTitle.MouseMove, DetailsLayoutPanel.MouseMove, MainLayoutPanel.MouseMove, Copyright.MouseMove, Version.MouseMove
 
         'マウス左ボタンが押されているときは、
         'フォームを移動する
