@@ -1424,7 +1424,6 @@ Module ExcelCellsPathModule
             Koug_NissSyussekiRange_Array = DirectCast(Koug_NissSyussekiLoad_Array.Clone(), String())
 
             '追加 R2.6
-            TextReader.Close()
             End Using
             '******************************************************
             'Rangeの再定義

@@ -115,7 +115,6 @@ Partial Public Class RangeSetForm
             Koug_NissSyuteiRange_Array = ReadLineToArray(sr.ReadLine).Clone
             Koug_NissKessekiRange_Array = ReadLineToArray(sr.ReadLine).Clone
             Koug_NissSyussekiRange_Array = ReadLineToArray(sr.ReadLine).Clone
-            sr.Close()
             End Using
             Teig_ArrayToRange()
             Chug_ArrayToRange()
