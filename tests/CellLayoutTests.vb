@@ -26,6 +26,8 @@ Public Class CellLayoutTests
             editor.Teig_ComJyuN_12.SelectedItem = "X"
             editor.Teig_ComJyuN_13.SelectedItem = "Y"
             editor.Koug_NumKihon_6.Value = 3
+            editor.Chug_ComJyuN_13.SelectedItem = "Z"
+            editor.Koug_ComKesN_9.SelectedItem = "Z"
             editor.Button_OK.PerformClick()
             Assert.Equal("X49", Teig_NissJyugyo3_Range)
             Assert.Equal("R3", Koug_NameCell_Range)
@@ -33,8 +35,12 @@ Public Class CellLayoutTests
 
             Teig_NissJyugyoRange_Array = {"F", "49"}
             Teig_NissJyugyoKei_Range = "V49"
+            Chug_NissJyugyoKei_Range = ""
+            Koug_NissKesseki12_Range = ""
             main = Start()
             Assert.Equal("Y49", Teig_NissJyugyoKei_Range)
+            Assert.Equal("Z" & Chug_NissJyugyoRange_Array(25), Chug_NissJyugyoKei_Range)
+            Assert.Equal("Z" & Koug_NissKessekiRange_Array(17), Koug_NissKesseki12_Range)
             main.NumericUpDown1.Value = 5
             Press(main.Btn_ResetNissuu)
             Press(main.Btn_Save)
