@@ -39,8 +39,8 @@ Public Class CellLayoutTests
             Koug_NissKesseki12_Range = ""
             main = Start()
             Assert.Equal("Y49", Teig_NissJyugyoKei_Range)
-            Assert.Equal("Z" & Chug_NissJyugyoRange_Array(25), Chug_NissJyugyoKei_Range)
-            Assert.Equal("Z" & Koug_NissKessekiRange_Array(17), Koug_NissKesseki12_Range)
+            Assert.Equal("Z56", Chug_NissJyugyoKei_Range)
+            Assert.Equal("Z62", Koug_NissKesseki12_Range)
             main.NumericUpDown1.Value = 5
             Press(main.Btn_ResetNissuu)
             Press(main.Btn_Save)
